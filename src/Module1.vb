@@ -47,7 +47,7 @@ Module Module1
     ''' </summary>
     Public H_rock As Single = 999  'Βάθος απαρομόρφωτου βράχου
     ''' <summary>
-    ''' Depth below the surface, compared against d and Hcr. A large default keeps gam_u and gam_l
+    ''' Depth below the surface, compared against d and d + Hcr. A large default keeps gam_u and gam_l
     ''' unreduced.
     ''' </summary>
     Public Hw As Single = 999      'Βάθος Υδροφόρου Ορίζοντα
@@ -229,13 +229,13 @@ Module Module1
                 gam_u_eff = (gam_u * Hw + (gam_u - 10) * (d - Hw)) / d
                 gam_l_eff = gam_l - 10
             Case Is >= d
-                If (Hw <= Hcr) Then
+                If (Hw <= d + Hcr) Then
                     gam_u_eff = gam_u
                     ' Weighted over a depth Hcr below the base: dry thickness (Hw-d) at gam_l and
                     ' the remaining (Hcr+d-Hw) submerged. Example: d=1, Hw=2, Hcr=3, gam_l=20
                     ' gives (20·1+10·2)/3 = 13.3.
                     gam_l_eff = ((gam_l * (Hw - d)) + (gam_l - 10) * (Hcr + d - Hw)) / Hcr
-                ElseIf (Hw >= Hcr) Then
+                ElseIf (Hw >= d + Hcr) Then
                     gam_u_eff = gam_u
                     gam_l_eff = gam_l
                 End If
