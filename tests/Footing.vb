@@ -1,0 +1,34 @@
+' Module1 is shared state and the forms want one thread, so the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Puts Module1's inputs back to the values it starts with and opens the main window as the
+''' program does, so each test sets only what it changes.
+''' </summary>
+Friend Module Footing
+
+    Sub Defaults()
+        B = 2 : L = 3 : d = 0 : alpha = 0
+        phi = 30 : coh = 5 : gam_u = 20 : gam_l = 20 : E_mod = 50 : Pois = 0.3
+        beta = 0 : S = 999 : Qsur = 0 : H_rock = 999 : Hw = 999
+        V = 1000 : Hx = 0 : Hy = 0 : Mx = 0 : Module1.My = 0 : xP = 0 : yP = 0
+    End Sub
+
+    Function OpenMain() As Form1
+        Dim main As New Form1
+        main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
+    ''' <summary>Opens the main window on the default inputs with the given changes made first.</summary>
+    Function NormalReport(ByVal changes As Action) As String
+        Defaults()
+        changes()
+        Using main As Form1 = OpenMain()
+            main.RadioButtonOutputNormal.Checked = True
+            Return main.textboxResults.Text
+        End Using
+    End Function
+
+End Module
