@@ -31,4 +31,22 @@ Friend Module Footing
         End Using
     End Function
 
+    ''' <summary>
+    ''' Clicks a button of the main window that opens a modal dialog, and works the dialog from a
+    ''' timer once it is shown, as a user would.
+    ''' </summary>
+    Sub WhileShown(Of T As Form)(ByVal button As Button, ByVal work As Action(Of T))
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       Dim dialog As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                       If dialog IsNot Nothing AndAlso dialog.Visible Then
+                                           timer.Stop()
+                                           work(dialog)
+                                       End If
+                                   End Sub
+            timer.Start()
+            button.PerformClick()
+        End Using
+    End Sub
+
 End Module
