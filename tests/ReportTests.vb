@@ -50,13 +50,13 @@ Public Class ReportTests
 
     <Fact>
     Public Sub SettlementSumsTenLayersDownToZcrOrTheRock()
-        ' Es = 1.2/Sqrt(6)·50000/0.91 = 26917; Zcr = (-5+Sqrt(481))/2 = 8.47 m.
-        Assert.Contains("Es = 26917 KN/m3", NormalReport(Sub() Return))
         Defaults()
         H_rock = 2
         Using main As Form1 = OpenMain()
             main.RadioButtonOutputMaximum.Checked = True
             Dim report As String = main.textboxResults.Text
+            ' Es = 1.2/Sqrt(6)·50000/0.91 = 26917; Zcr = (-5+Sqrt(481))/2 = 8.47 m.
+            Assert.Contains("Es = 1.2*(1/Sqrt(B*L))*(E_mod*10^3)/(1-Pois^2) = 26917 KN/m3", report)
             Assert.Contains("Zcr = (-(B+L)+Sqrt((B+L)^2+4*((1/0.05)-1)*(B*L)))/2 = 8.47 m", report)
             Assert.Contains("Z_calc = (if Zcr<=H_rock then Z_calc=Zcr else Z_calc=H_rock) = 2.00 m", report)
             ' Ten layers of 0.2 m: Σ 6/((2+z)(3+z))·166.7·0.2/26917 over z = 0.1 … 1.9.
