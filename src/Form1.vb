@@ -54,6 +54,9 @@ Public Class Form1
             Dim PrintResult As DialogResult
             PrintResult = PrintDialog1.ShowDialog()
             If PrintResult = DialogResult.OK Then
+                ' A preview leaves its own controller on the document, so the printer's is put back
+                ' here, the one a PrintDocument has by default.
+                PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New StandardPrintController)
                 PrintDocument1.Print()
             End If
         Catch ex As Exception
@@ -109,6 +112,9 @@ Public Class Form1
             ' Reloaded so a preview after an earlier print or preview starts from the first page.
             StringToPrint = textboxResults.Text
             PrintPreviewDialog1.Document = PrintDocument1
+            ' A plain controller, which the preview replaces with its own, so an earlier print's
+            ' controller does not send the preview's pages to the printer.
+            PrintDocument1.PrintController = New StandardPrintController
             PrintPreviewDialog1.ShowDialog()
         Catch ex As Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
