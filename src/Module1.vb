@@ -291,8 +291,8 @@ Module Module1
         ' 6, coh=5, phi=30 gives a base of 0.905, so iq=0.852 for mTheta=1.6.
         iq = (1 - (Hd / (V + (Beff * Leff) * coh / Math.Tan((phi * Math.PI / 180))))) ^ mTheta
         ic = iq - (1 - iq) / (Nc * Math.Tan((phi * Math.PI / 180)))
-        ' Exponent mTheta-1 is at least 0, since mTheta ≥ 1. For the example above, ig=0.942.
-        ig = (1 - (Hd / (V + (Beff * Leff) * coh / Math.Tan((phi * Math.PI / 180))))) ^ (mTheta - 1)
+        ' Exponent mTheta+1, so ig is at most iq. For the example above, ig=0.771.
+        ig = (1 - (Hd / (V + (Beff * Leff) * coh / Math.Tan((phi * Math.PI / 180))))) ^ (mTheta + 1)
 
         'Partial Contributions
         Sq_ult = ((gam_u_eff * d + Qsur) * Fact_S) * (Nq * sq * bq * gq_eff * iq)
@@ -622,7 +622,7 @@ Module Module1
                 ResultText = ResultText + "Hd = (Hx^2+Hy^2)^0.5 = " + Format(Hd, "0.00") + " KN" + vbCrLf
                 ResultText = ResultText + "ic = iq-(1-iq)/(Nc*Tan(phi)) = " + Format(ic, "0.000") + vbCrLf
                 ResultText = ResultText + "iq = (1-Hd/(V+(Beff*Leff)*coh/Tan(phi)))^mTheta = " + Format(iq, "0.000") + vbCrLf
-                ResultText = ResultText + "ig = (1-Hd/(V+(Beff*Leff)*coh/Tan(phi)))^(mTheta-1) = " + Format(ig, "0.000") + vbCrLf
+                ResultText = ResultText + "ig = (1-Hd/(V+(Beff*Leff)*coh/Tan(phi)))^(mTheta+1) = " + Format(ig, "0.000") + vbCrLf
                 ResultText = ResultText + vbCrLf
 
                 ResultText = ResultText + "--------- ΕΠΙΜΕΡΟΥΣ ΠΑΡΑΓΟΝΤΕΣ ΟΡΙΑΚΗΣ ΤΑΣΗΣ ΘΡΑΥΣΗΣ ------------------" + vbCrLf

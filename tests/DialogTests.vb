@@ -66,8 +66,9 @@ Public Class DialogTests
             Assert.Equal(200, Hx)
             Dim report As String = main.textboxResults.Text
             ' S_mean = 1500/6 = 250; Hstab = 1500·Tan30+30 = 896.0, so SFslide = 896.0/200 = 4.48.
+            ' S_ult = Sc_ult 161.1 + Sg_ult 0.5·2·20·20.09·0.8·0.6986 = 224.6, so SFbear = 385.7/250.
             Assert.Contains("S_mean = V/(Beff*Leff) = 250.0 KPa", report)
-            Assert.Contains("SFbear = S_ult/S_mean = 1.83", report)
+            Assert.Contains("SFbear = S_ult/S_mean = 1.54", report)
             Assert.Contains("SFslide = min(SFslide_X, SFslide_Y) = 4.48", report)
         End Using
     End Sub

@@ -43,8 +43,10 @@ Public Class ReportTests
         Assert.Contains("Hstab = 619.09 KN", report)
         Assert.Contains("Hinstab_X = 23.31 KN", report)
         Assert.Contains("SFslide = min(SFslide_X, SFslide_Y) = 26.56", report)
-        ' The horizontal load lowers iq to (1-200/1052.0)^1.6 = 0.714 and bq to (1-0.1745·Tan30)^2 = 0.809.
+        ' The horizontal load lowers iq to (1-200/1052.0)^1.6 = 0.714, ig to (1-200/1052.0)^2.6 = 0.578
+        ' and bq to (1-0.1745·Tan30)^2 = 0.809.
         Assert.Contains("iq = 0.714", report)
+        Assert.Contains("ig = 0.578", report)
         Assert.Contains("bq = 0.809", report)
     End Sub
 
