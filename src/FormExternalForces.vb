@@ -1,5 +1,6 @@
 Public Class FormExternalForces
 
+    Private Loading As Boolean = True
 
     ''' <summary>
     ''' When shown with ShowDialog, the form closes only after this handler returns, so TOTAL still
@@ -11,9 +12,9 @@ Public Class FormExternalForces
     End Sub
 
     ''' <summary>
-    ''' Setting each Text fires that box's TextChanged handler, so loading writes the displayed
-    ''' values back into the shared ones and runs TOTAL once per box. Forces and moments show no
-    ''' decimals, so V = 12.6 shows "13" and becomes 13.
+    ''' Setting each Text fires that box's TextChanged handler, which passes over the box while
+    ''' Loading, so the shared values keep the decimals that the boxes do not show: V = 12.6 shows
+    ''' "13" and stays 12.6.
     ''' </summary>
     Private Sub FormExternalForces_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TextBoxVerticalForce.Text = Format(V, "0")
@@ -24,12 +25,14 @@ Public Class FormExternalForces
         TextBoxHorizontalMomentY.Text = Format(Module1.My, "0")
         TextBoxActPointX.Text = Format(xP, "0.00")
         TextBoxActPointY.Text = Format(yP, "0.00")
+        Loading = False
     End Sub
 
     Private Sub TextBoxVerticalForce_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxVerticalForce.TextChanged
-        ' A lone "." or an empty box cannot be converted by CSng, so the warning is shown, V keeps
-        ' its last value, and TOTAL still runs.
-        If (TextBoxVerticalForce.Text = ".") Or (TextBoxVerticalForce.Text = "") Then
+        If Loading Then Exit Sub
+        ' Text that is not a number, such as an empty box or a lone "." or "-", cannot be converted
+        ' by CSng, so the warning is shown, V keeps its last value, and TOTAL still runs.
+        If Not IsNumeric(TextBoxVerticalForce.Text) Then
             MsgBox("Δώσε έναν αριθμό!", MsgBoxStyle.OkOnly, "Προσοχή")
         Else
             V = CSng(TextBoxVerticalForce.Text)
@@ -38,7 +41,8 @@ Public Class FormExternalForces
     End Sub
 
     Private Sub TextBoxHorizontalForceX_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxHorizontalForceX.TextChanged
-        If (TextBoxHorizontalForceX.Text = ".") Or (TextBoxHorizontalForceX.Text = "") Then
+        If Loading Then Exit Sub
+        If Not IsNumeric(TextBoxHorizontalForceX.Text) Then
             MsgBox("Δώσε έναν αριθμό!", MsgBoxStyle.OkOnly, "Προσοχή")
         Else
             Hx = CSng(TextBoxHorizontalForceX.Text)
@@ -47,7 +51,8 @@ Public Class FormExternalForces
     End Sub
 
     Private Sub TextBoxHorizontalForceY_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxHorizontalForceY.TextChanged
-        If (TextBoxHorizontalForceY.Text = ".") Or (TextBoxHorizontalForceY.Text = "") Then
+        If Loading Then Exit Sub
+        If Not IsNumeric(TextBoxHorizontalForceY.Text) Then
             MsgBox("Δώσε έναν αριθμό!", MsgBoxStyle.OkOnly, "Προσοχή")
         Else
             Hy = CSng(TextBoxHorizontalForceY.Text)
@@ -56,7 +61,8 @@ Public Class FormExternalForces
     End Sub
 
     Private Sub TextBoxHorizontalMomentX_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxHorizontalMomentX.TextChanged
-        If (TextBoxHorizontalMomentX.Text = ".") Or (TextBoxHorizontalMomentX.Text = "") Then
+        If Loading Then Exit Sub
+        If Not IsNumeric(TextBoxHorizontalMomentX.Text) Then
             MsgBox("Δώσε έναν αριθμό!", MsgBoxStyle.OkOnly, "Προσοχή")
         Else
             Mx = CSng(TextBoxHorizontalMomentX.Text)
@@ -65,7 +71,8 @@ Public Class FormExternalForces
     End Sub
 
     Private Sub TextBoxHorizontalMomentY_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxHorizontalMomentY.TextChanged
-        If (TextBoxHorizontalMomentY.Text = ".") Or (TextBoxHorizontalMomentY.Text = "") Then
+        If Loading Then Exit Sub
+        If Not IsNumeric(TextBoxHorizontalMomentY.Text) Then
             MsgBox("Δώσε έναν αριθμό!", MsgBoxStyle.OkOnly, "Προσοχή")
         Else
             Module1.My = CSng(TextBoxHorizontalMomentY.Text)
@@ -74,7 +81,8 @@ Public Class FormExternalForces
     End Sub
 
     Private Sub TextBoxActPointX_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxActPointX.TextChanged
-        If (TextBoxActPointX.Text = ".") Or (TextBoxActPointX.Text = "") Then
+        If Loading Then Exit Sub
+        If Not IsNumeric(TextBoxActPointX.Text) Then
             MsgBox("Δώσε έναν αριθμό!", MsgBoxStyle.OkOnly, "Προσοχή")
         Else
             xP = CSng(TextBoxActPointX.Text)
@@ -83,7 +91,8 @@ Public Class FormExternalForces
     End Sub
 
     Private Sub TextBoxActPointY_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxActPointY.TextChanged
-        If (TextBoxActPointY.Text = ".") Or (TextBoxActPointY.Text = "") Then
+        If Loading Then Exit Sub
+        If Not IsNumeric(TextBoxActPointY.Text) Then
             MsgBox("Δώσε έναν αριθμό!", MsgBoxStyle.OkOnly, "Προσοχή")
         Else
             yP = CSng(TextBoxActPointY.Text)

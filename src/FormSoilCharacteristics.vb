@@ -1,5 +1,7 @@
 Public Class FormSoilCharacteristics
 
+    Private Loading As Boolean = True
+
     Private Sub ButtonAcceptCharacteristics_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAcceptCharacteristics.Click
         DialogResult = DialogResult.OK
         Call TOTAL()
@@ -17,10 +19,12 @@ Public Class FormSoilCharacteristics
         TextBoxSurfaceLoad.Text = Format(Qsur, "0")
         TextBoxRockDepth.Text = Format(H_rock, "0.00")
         TextBoxWaterDepth.Text = Format(Hw, "0.00")
+        Loading = False
     End Sub
 
     Private Sub TextBoxFrictionAngle_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxFrictionAngle.TextChanged
-        If (TextBoxFrictionAngle.Text = ".") Or (TextBoxFrictionAngle.Text = "") Then
+        If Loading Then Exit Sub
+        If Not IsNumeric(TextBoxFrictionAngle.Text) Then
             MsgBox("Δώσε έναν αριθμό!", MsgBoxStyle.OkOnly, "Προσοχή")
         Else
             phi = CSng(TextBoxFrictionAngle.Text)
@@ -29,7 +33,8 @@ Public Class FormSoilCharacteristics
     End Sub
 
     Private Sub TextBoxCohesion_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxCohesion.TextChanged
-        If (TextBoxCohesion.Text = ".") Or (TextBoxCohesion.Text = "") Then
+        If Loading Then Exit Sub
+        If Not IsNumeric(TextBoxCohesion.Text) Then
             MsgBox("Δώσε έναν αριθμό!", MsgBoxStyle.OkOnly, "Προσοχή")
         Else
             coh = CSng(TextBoxCohesion.Text)
@@ -38,7 +43,8 @@ Public Class FormSoilCharacteristics
     End Sub
 
     Private Sub TextBoxUnitWeightUpper_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxUnitWeightUpper.TextChanged
-        If (TextBoxUnitWeightUpper.Text = ".") Or (TextBoxUnitWeightUpper.Text = "") Then
+        If Loading Then Exit Sub
+        If Not IsNumeric(TextBoxUnitWeightUpper.Text) Then
             MsgBox("Δώσε έναν αριθμό!", MsgBoxStyle.OkOnly, "Προσοχή")
         Else
             gam_u = CSng(TextBoxUnitWeightUpper.Text)
@@ -47,7 +53,8 @@ Public Class FormSoilCharacteristics
     End Sub
 
     Private Sub TextBoxUnitWeightLower_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxUnitWeightLower.TextChanged
-        If (TextBoxUnitWeightLower.Text = ".") Or (TextBoxUnitWeightLower.Text = "") Then
+        If Loading Then Exit Sub
+        If Not IsNumeric(TextBoxUnitWeightLower.Text) Then
             MsgBox("Δώσε έναν αριθμό!", MsgBoxStyle.OkOnly, "Προσοχή")
         Else
             gam_l = CSng(TextBoxUnitWeightLower.Text)
@@ -56,7 +63,8 @@ Public Class FormSoilCharacteristics
     End Sub
 
     Private Sub TextBoxElasticityModulus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxElasticityModulus.TextChanged
-        If (TextBoxElasticityModulus.Text = ".") Or (TextBoxElasticityModulus.Text = "") Then
+        If Loading Then Exit Sub
+        If Not IsNumeric(TextBoxElasticityModulus.Text) Then
             MsgBox("Δώσε έναν αριθμό!", MsgBoxStyle.OkOnly, "Προσοχή")
         Else
             E_mod = CSng(TextBoxElasticityModulus.Text)
@@ -65,7 +73,8 @@ Public Class FormSoilCharacteristics
     End Sub
 
     Private Sub TextBoxPoissonRatio_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxPoissonRatio.TextChanged
-        If (TextBoxPoissonRatio.Text = ".") Or (TextBoxPoissonRatio.Text = "") Then
+        If Loading Then Exit Sub
+        If Not IsNumeric(TextBoxPoissonRatio.Text) Then
             MsgBox("Δώσε έναν αριθμό!", MsgBoxStyle.OkOnly, "Προσοχή")
         Else
             Pois = CSng(TextBoxPoissonRatio.Text)
@@ -74,7 +83,8 @@ Public Class FormSoilCharacteristics
     End Sub
 
     Private Sub TextBoxGroundInclination_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxGroundInclination.TextChanged
-        If (TextBoxGroundInclination.Text = ".") Or (TextBoxGroundInclination.Text = "") Then
+        If Loading Then Exit Sub
+        If Not IsNumeric(TextBoxGroundInclination.Text) Then
             MsgBox("Δώσε έναν αριθμό!", MsgBoxStyle.OkOnly, "Προσοχή")
         Else
             beta = CSng(TextBoxGroundInclination.Text)
@@ -83,7 +93,8 @@ Public Class FormSoilCharacteristics
     End Sub
 
     Private Sub TextBoxSlopeDistance_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxSlopeDistance.TextChanged
-        If (TextBoxSlopeDistance.Text = ".") Or (TextBoxSlopeDistance.Text = "") Then
+        If Loading Then Exit Sub
+        If Not IsNumeric(TextBoxSlopeDistance.Text) Then
             MsgBox("Δώσε έναν αριθμό!", MsgBoxStyle.OkOnly, "Προσοχή")
         Else
             S = CSng(TextBoxSlopeDistance.Text)
@@ -92,7 +103,8 @@ Public Class FormSoilCharacteristics
     End Sub
 
     Private Sub TextBoxSurfaceLoad_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxSurfaceLoad.TextChanged
-        If (TextBoxSurfaceLoad.Text = ".") Or (TextBoxSurfaceLoad.Text = "") Then
+        If Loading Then Exit Sub
+        If Not IsNumeric(TextBoxSurfaceLoad.Text) Then
             MsgBox("Δώσε έναν αριθμό!", MsgBoxStyle.OkOnly, "Προσοχή")
         Else
             Qsur = CSng(TextBoxSurfaceLoad.Text)
@@ -101,7 +113,8 @@ Public Class FormSoilCharacteristics
     End Sub
 
     Private Sub TextBoxRockDepth_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxRockDepth.TextChanged
-        If (TextBoxRockDepth.Text = ".") Or (TextBoxRockDepth.Text = "") Then
+        If Loading Then Exit Sub
+        If Not IsNumeric(TextBoxRockDepth.Text) Then
             MsgBox("Δώσε έναν αριθμό!", MsgBoxStyle.OkOnly, "Προσοχή")
         Else
             H_rock = CSng(TextBoxRockDepth.Text)
@@ -110,7 +123,8 @@ Public Class FormSoilCharacteristics
     End Sub
 
     Private Sub TextBoxWaterDepth_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxWaterDepth.TextChanged
-        If (TextBoxWaterDepth.Text = ".") Or (TextBoxWaterDepth.Text = "") Then
+        If Loading Then Exit Sub
+        If Not IsNumeric(TextBoxWaterDepth.Text) Then
             MsgBox("Δώσε έναν αριθμό!", MsgBoxStyle.OkOnly, "Προσοχή")
         Else
             Hw = CSng(TextBoxWaterDepth.Text)

@@ -3,12 +3,16 @@ Public Class DialogTests
     <Fact>
     Public Sub SoilDialogSendsTypedValuesToTheReport()
         Defaults()
+        ' The box shows "50", and opening the dialog keeps 50.4.
+        E_mod = 50.4
         Using main As Form1 = OpenMain()
             main.RadioButtonOutputNormal.Checked = True
             Dim loaded As String = Nothing
+            Dim minusWarnings As Integer
             WhileShown(Of FormSoilCharacteristics)(main.ButtonSoilCharacteristics,
                 Sub(dialog)
                     loaded = dialog.TextBoxPoissonRatio.Text
+                    minusWarnings = TypeAnsweringWarnings(dialog.TextBoxCohesion, "-")
                     dialog.TextBoxFrictionAngle.Text = "35"
                     dialog.TextBoxCohesion.Text = "10"
                     dialog.TextBoxWaterDepth.Text = "1"
@@ -16,6 +20,8 @@ Public Class DialogTests
                 End Sub)
             main.Refresh()
             Assert.Equal("0.30", loaded)
+            Assert.Equal(1, minusWarnings)
+            Assert.Equal(50.4F, E_mod)
             Assert.Equal(35, phi)
             Assert.Equal(10, coh)
             Assert.Equal(1, Hw)
@@ -34,13 +40,24 @@ Public Class DialogTests
         Defaults()
         Using main As Form1 = OpenMain()
             main.RadioButtonOutputNormal.Checked = True
+            Dim overWarnings, underWarnings, minusWarnings As Integer
+            Dim keptB, keptL As Single
             WhileShown(Of FormGeometry)(main.ButtonGeometry,
                 Sub(dialog)
+                    ' B = 4 over L = 3, and then L = 1 under B = 2.5, are each warned of and not kept.
+                    overWarnings = TypeAnsweringWarnings(dialog.TextBoxWidth, "4")
+                    keptB = B
                     dialog.TextBoxWidth.Text = "2.5"
+                    underWarnings = TypeAnsweringWarnings(dialog.TextBoxLength, "1")
+                    keptL = L
+                    minusWarnings = TypeAnsweringWarnings(dialog.TextBoxFoundationDepth, "-")
                     dialog.TextBoxFoundationDepth.Text = "1"
                     dialog.ButtonAcceptGeometry.PerformClick()
                 End Sub)
             main.Refresh()
+            Assert.Equal({1, 1, 1}, {overWarnings, underWarnings, minusWarnings})
+            Assert.Equal(2.0F, keptB)
+            Assert.Equal(3.0F, keptL)
             Assert.Equal(2.5, B)
             Assert.Equal(1, d)
             Dim report As String = main.textboxResults.Text
@@ -54,14 +71,20 @@ Public Class DialogTests
     <Fact>
     Public Sub ExternalForcesDialogSendsTypedValuesToTheReport()
         Defaults()
+        ' The box shows "0", and opening the dialog keeps 0.4.
+        Hy = 0.4
         Using main As Form1 = OpenMain()
+            Dim minusWarnings As Integer
             WhileShown(Of FormExternalForces)(main.ButtonExternalForces,
                 Sub(dialog)
+                    minusWarnings = TypeAnsweringWarnings(dialog.TextBoxVerticalForce, "-")
                     dialog.TextBoxVerticalForce.Text = "1500"
                     dialog.TextBoxHorizontalForceX.Text = "200"
                     dialog.ButtonAcceptCharacteristics.PerformClick()
                 End Sub)
             main.Refresh()
+            Assert.Equal(1, minusWarnings)
+            Assert.Equal(0.4F, Hy)
             Assert.Equal(1500, V)
             Assert.Equal(200, Hx)
             Dim report As String = main.textboxResults.Text

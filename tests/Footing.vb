@@ -49,4 +49,23 @@ Friend Module Footing
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Types the text into a box of an open dialog, as a user would, and answers each warning that
+    ''' it brings up with OK. Returns how many warnings there were.
+    ''' </summary>
+    Function TypeAnsweringWarnings(ByVal box As TextBox, ByVal text As String) As Integer
+        Dim warnings As Integer = 0
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       For Each warning As Form In Application.OpenForms.OfType(Of Form)().Where(Function(f) f.Text = "Προσοχή").ToList()
+                                           warnings += 1
+                                           warning.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            box.Text = text
+        End Using
+        Return warnings
+    End Function
+
 End Module
