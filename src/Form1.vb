@@ -21,9 +21,10 @@ Public Class Form1
 
     ''' <summary>
     ''' Recomputes the report when the form regains focus, so values entered in the modal input
-    ''' dialogs show in the results.
+    ''' dialogs show in the results. A closing dialog gives the focus back to the button that
+    ''' opened it, which activates the form without firing the form's own GotFocus.
     ''' </summary>
-    Private Sub Form1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.GotFocus
+    Private Sub Form1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.GotFocus, MyBase.Activated
         TOTAL()
         textboxResults.Font = New System.Drawing.Font("Microsoft Sans Serif", 9, Drawing.FontStyle.Bold)
         textboxResults.Text = ResultText
@@ -241,7 +242,7 @@ Public Class Form1
     Private Sub ButtonGeometry_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonGeometry.Click
         Dim FormGeometry As New FormGeometry
         ' Modal. Nothing is read back from the dialog here, and the report is refreshed by the
-        ' GotFocus and Paint handlers.
+        ' Activated and Paint handlers.
         FormGeometry.ShowDialog()
     End Sub
 
