@@ -12,9 +12,12 @@ Public Class Form1
         'Add any initialization after the InitializeComponent() call
     End Sub
 
+    ' One font for the report, set again on each reload of the report.
+    Private ResultFont As New Font("Microsoft Sans Serif", 9, FontStyle.Bold)
+
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TOTAL()
-        textboxResults.Font = New System.Drawing.Font("Microsoft Sans Serif", 9, Drawing.FontStyle.Bold)
+        textboxResults.Font = ResultFont
         textboxResults.Text = ResultText
     End Sub
 
@@ -26,7 +29,7 @@ Public Class Form1
     ''' </summary>
     Private Sub Form1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.GotFocus, MyBase.Activated
         TOTAL()
-        textboxResults.Font = New System.Drawing.Font("Microsoft Sans Serif", 9, Drawing.FontStyle.Bold)
+        textboxResults.Font = ResultFont
         textboxResults.Text = ResultText
     End Sub
 
@@ -36,7 +39,7 @@ Public Class Form1
     ''' </summary>
     Private Sub Form1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         TOTAL()
-        textboxResults.Font = New System.Drawing.Font("Microsoft Sans Serif", 9, Drawing.FontStyle.Bold)
+        textboxResults.Font = ResultFont
         textboxResults.Text = ResultText
     End Sub
 
@@ -136,21 +139,21 @@ Public Class Form1
     Private Sub RadioButtonOutputMinimum_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonOutputMinimum.CheckedChanged
         OutputIndex = 1 'Συνοπτικά
         TOTAL()
-        textboxResults.Font = New System.Drawing.Font("Microsoft Sans Serif", 9, Drawing.FontStyle.Bold)
+        textboxResults.Font = ResultFont
         textboxResults.Text = ResultText
     End Sub
 
     Private Sub RadioButtonOutputNormal_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonOutputNormal.CheckedChanged
         OutputIndex = 2 'Κανονικά
         TOTAL()
-        textboxResults.Font = New System.Drawing.Font("Microsoft Sans Serif", 9, Drawing.FontStyle.Bold)
+        textboxResults.Font = ResultFont
         textboxResults.Text = ResultText
     End Sub
 
     Private Sub RadioButtonOutputMaximum_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonOutputMaximum.CheckedChanged
         OutputIndex = 3 'Αναλυτικά
         TOTAL()
-        textboxResults.Font = New System.Drawing.Font("Microsoft Sans Serif", 9, Drawing.FontStyle.Bold)
+        textboxResults.Font = ResultFont
         textboxResults.Text = ResultText
     End Sub
 
@@ -214,28 +217,28 @@ Public Class Form1
     Private Sub CheckBoxInputData_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxInputData.CheckedChanged
         SelectionOfOutput()
         TOTAL()
-        textboxResults.Font = New System.Drawing.Font("Microsoft Sans Serif", 9, Drawing.FontStyle.Bold)
+        textboxResults.Font = ResultFont
         textboxResults.Text = ResultText
     End Sub
 
     Private Sub CheckBoxBearingCapacity_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxBearingCapacity.CheckedChanged
         SelectionOfOutput()
         TOTAL()
-        textboxResults.Font = New System.Drawing.Font("Microsoft Sans Serif", 9, Drawing.FontStyle.Bold)
+        textboxResults.Font = ResultFont
         textboxResults.Text = ResultText
     End Sub
 
     Private Sub CheckBoxSlidingCheck_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxSlidingCheck.CheckedChanged
         SelectionOfOutput()
         TOTAL()
-        textboxResults.Font = New System.Drawing.Font("Microsoft Sans Serif", 9, Drawing.FontStyle.Bold)
+        textboxResults.Font = ResultFont
         textboxResults.Text = ResultText
     End Sub
 
     Private Sub CheckBoxSettelment_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxSettelment.CheckedChanged
         SelectionOfOutput()
         TOTAL()
-        textboxResults.Font = New System.Drawing.Font("Microsoft Sans Serif", 9, Drawing.FontStyle.Bold)
+        textboxResults.Font = ResultFont
         textboxResults.Text = ResultText
     End Sub
 
