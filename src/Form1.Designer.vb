@@ -70,7 +70,7 @@ Partial Public Class Form1
         '
         'textboxResults
         '
-        Me.textboxResults.Anchor = CType(15, System.Windows.Forms.AnchorStyles)
+        Me.textboxResults.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
         Me.textboxResults.Location = New System.Drawing.Point(216, 152)
         Me.textboxResults.Multiline = True
         Me.textboxResults.Name = "textboxResults"
@@ -83,7 +83,7 @@ Partial Public Class Form1
         '
         'btnPrint
         '
-        Me.btnPrint.Anchor = CType(10, System.Windows.Forms.AnchorStyles)
+        Me.btnPrint.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
         Me.btnPrint.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.btnPrint.Location = New System.Drawing.Point(288, 472)
         Me.btnPrint.Name = "btnPrint"
@@ -96,7 +96,7 @@ Partial Public Class Form1
         '
         'btnExit
         '
-        Me.btnExit.Anchor = CType(10, System.Windows.Forms.AnchorStyles)
+        Me.btnExit.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
         Me.btnExit.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.btnExit.Location = New System.Drawing.Point(728, 472)
         Me.btnExit.Name = "btnExit"
@@ -119,7 +119,7 @@ Partial Public Class Form1
         '
         'btnPageSetup
         '
-        Me.btnPageSetup.Anchor = CType(10, System.Windows.Forms.AnchorStyles)
+        Me.btnPageSetup.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
         Me.btnPageSetup.Location = New System.Drawing.Point(392, 472)
         Me.btnPageSetup.Name = "btnPageSetup"
         Me.btnPageSetup.Size = New System.Drawing.Size(72, 32)
@@ -128,7 +128,7 @@ Partial Public Class Form1
         '
         'btnPrintPriview
         '
-        Me.btnPrintPriview.Anchor = CType(10, System.Windows.Forms.AnchorStyles)
+        Me.btnPrintPriview.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
         Me.btnPrintPriview.Location = New System.Drawing.Point(496, 472)
         Me.btnPrintPriview.Name = "btnPrintPriview"
         Me.btnPrintPriview.Size = New System.Drawing.Size(72, 32)
@@ -246,7 +246,7 @@ Partial Public Class Form1
         '
         'ButtonGeometry
         '
-        Me.ButtonGeometry.Anchor = CType(6, System.Windows.Forms.AnchorStyles)
+        Me.ButtonGeometry.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
         Me.ButtonGeometry.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ButtonGeometry.ForeColor = System.Drawing.Color.Black
         Me.ButtonGeometry.Location = New System.Drawing.Point(16, 32)
@@ -257,7 +257,7 @@ Partial Public Class Form1
         '
         'ButtonSoilCharacteristics
         '
-        Me.ButtonSoilCharacteristics.Anchor = CType(6, System.Windows.Forms.AnchorStyles)
+        Me.ButtonSoilCharacteristics.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
         Me.ButtonSoilCharacteristics.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ButtonSoilCharacteristics.ForeColor = System.Drawing.Color.Black
         Me.ButtonSoilCharacteristics.Location = New System.Drawing.Point(16, 128)
@@ -268,7 +268,7 @@ Partial Public Class Form1
         '
         'ButtonExternalForces
         '
-        Me.ButtonExternalForces.Anchor = CType(6, System.Windows.Forms.AnchorStyles)
+        Me.ButtonExternalForces.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
         Me.ButtonExternalForces.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ButtonExternalForces.ForeColor = System.Drawing.Color.Black
         Me.ButtonExternalForces.Location = New System.Drawing.Point(16, 224)
