@@ -11,11 +11,11 @@ Partial Public Class Form1
         MyBase.Dispose(disposing)
     End Sub
 
-    'Required by the Windows FormS Designer
+    'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    'NOTE: The following procedure is required by the Windows FormS Designer
-    'It can be modified using the Windows FormS Designer. 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer. 
     'Do not modify it using the code editor.
     Friend WithEvents textboxResults As System.Windows.Forms.TextBox
     Friend WithEvents btnPrint As System.Windows.Forms.Button

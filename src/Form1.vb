@@ -6,7 +6,7 @@ Public Class Form1
     Public Sub New()
         MyBase.New()
 
-        'This call is required by the Windows FormS Designer.
+        'This call is required by the Windows Form Designer.
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call

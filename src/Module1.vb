@@ -364,7 +364,7 @@ Module Module1
         ' 26918.
         Es = (1.2 * (1 / Math.Sqrt(B * L))) * ((E_mod * 1000) / (1 - (Pois ^ 2)))
 
-        ' Positive root of z² + (B+L)·z - 19·B·L = 0, i.e. the depth where the line-275 ratio
+        ' Positive root of z² + (B+L)·z - 19·B·L = 0, i.e. the depth where the sig(i) ratio
         ' B·L/((B+z)(L+z)) falls to 1/20. Example: B=2, L=3 gives (-5+Sqrt(481))/2 = 8.47 m.
         Zcr = (-(B + L) + Math.Sqrt((B + L) ^ 2 + 76 * (B * L))) / 2
 
