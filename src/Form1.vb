@@ -55,9 +55,7 @@ Public Class Form1
             ' Reloaded on every print, because PrintPage consumes this string page by page.
             StringToPrint = textboxResults.Text
             PrintDialog1.Document = PrintDocument1
-            Dim PrintResult As DialogResult
-            PrintResult = PrintDialog1.ShowDialog()
-            If PrintResult = DialogResult.OK Then
+            If PrintDialog1.ShowDialog() = DialogResult.OK Then
                 ' A preview leaves its own controller on the document, so the printer's is put back
                 ' here, the one a PrintDocument has by default.
                 PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New StandardPrintController)
@@ -70,7 +68,6 @@ Public Class Form1
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim LinesFilled, CharsFilled As Integer
-        Dim PrintText As String
         Dim PrintRect As New RectangleF(e.MarginBounds.Left, e.MarginBounds.Top, e.MarginBounds.Width, e.MarginBounds.Height)
         ' One line height is taken off the measuring height, so the text counted here fits inside
         ' PrintRect with room to spare and the last line on the page is not clipped.
@@ -83,11 +80,8 @@ Public Class Form1
 
         e.Graphics.MeasureString(StringToPrint, PrintFont, sz, sf, CharsFilled, LinesFilled)
         ' CharsFilled is how many characters fit on this page. For a 5000 character report where
-        ' 3200 fit, this page prints 3200 and the next page starts at character 3200 of the
-        ' remaining 1800.
-        PrintText = StringToPrint.Substring(0, CharsFilled)
-
-        e.Graphics.DrawString(PrintText, PrintFont, Brushes.Black, PrintRect, sf)
+        ' 3200 fit, this page prints 3200 and the next page prints the remaining 1800.
+        e.Graphics.DrawString(StringToPrint.Substring(0, CharsFilled), PrintFont, Brushes.Black, PrintRect, sf)
 
         If CharsFilled < StringToPrint.Length Then
             StringToPrint = StringToPrint.Substring(CharsFilled)
