@@ -42,7 +42,7 @@
         Me.Label7 = New System.Windows.Forms.Label
         Me.TextBoxActPointY = New System.Windows.Forms.TextBox
         Me.Label19 = New System.Windows.Forms.Label
-        Me.ButtonAcceptCharacteristics = New System.Windows.Forms.Button
+        Me.ButtonAcceptExternalForces = New System.Windows.Forms.Button
         Me.GroupBoxExternalForces.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -296,22 +296,22 @@
         Me.Label19.TabIndex = 14
         Me.Label19.Text = "Σημείο εφαρμογής δυνάμεων κατά Υ (m)"
         '
-        'ButtonAcceptCharacteristics
+        'ButtonAcceptExternalForces
         '
-        Me.ButtonAcceptCharacteristics.BackColor = System.Drawing.SystemColors.Control
-        Me.ButtonAcceptCharacteristics.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.ButtonAcceptCharacteristics.Location = New System.Drawing.Point(320, 568)
-        Me.ButtonAcceptCharacteristics.Name = "ButtonAcceptCharacteristics"
-        Me.ButtonAcceptCharacteristics.Size = New System.Drawing.Size(112, 24)
-        Me.ButtonAcceptCharacteristics.TabIndex = 7
-        Me.ButtonAcceptCharacteristics.Text = "Επιστροφή"
+        Me.ButtonAcceptExternalForces.BackColor = System.Drawing.SystemColors.Control
+        Me.ButtonAcceptExternalForces.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.ButtonAcceptExternalForces.Location = New System.Drawing.Point(320, 568)
+        Me.ButtonAcceptExternalForces.Name = "ButtonAcceptExternalForces"
+        Me.ButtonAcceptExternalForces.Size = New System.Drawing.Size(112, 24)
+        Me.ButtonAcceptExternalForces.TabIndex = 7
+        Me.ButtonAcceptExternalForces.Text = "Επιστροφή"
         '
         'FormExternalForces
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.SystemColors.ActiveCaptionText
         Me.ClientSize = New System.Drawing.Size(458, 608)
-        Me.Controls.Add(Me.ButtonAcceptCharacteristics)
+        Me.Controls.Add(Me.ButtonAcceptExternalForces)
         Me.Controls.Add(Me.GroupBoxExternalForces)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
@@ -338,7 +338,7 @@
     Friend WithEvents TextBoxHorizontalForceY As System.Windows.Forms.TextBox
     Friend WithEvents TextBoxHorizontalForceX As System.Windows.Forms.TextBox
     Friend WithEvents TextBoxVerticalForce As System.Windows.Forms.TextBox
-    Friend WithEvents ButtonAcceptCharacteristics As System.Windows.Forms.Button
+    Friend WithEvents ButtonAcceptExternalForces As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label

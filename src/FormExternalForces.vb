@@ -6,7 +6,7 @@ Public Class FormExternalForces
     ''' When shown with ShowDialog, the form closes only after this handler returns, so TOTAL still
     ''' runs first.
     ''' </summary>
-    Private Sub ButtonAcceptCharacteristics_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAcceptCharacteristics.Click
+    Private Sub ButtonAcceptExternalForces_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAcceptExternalForces.Click
         DialogResult = DialogResult.OK
         Call TOTAL()
     End Sub

@@ -80,7 +80,7 @@ Public Class DialogTests
                     minusWarnings = TypeAnsweringWarnings(dialog.TextBoxVerticalForce, "-")
                     dialog.TextBoxVerticalForce.Text = "1500"
                     dialog.TextBoxHorizontalForceX.Text = "200"
-                    dialog.ButtonAcceptCharacteristics.PerformClick()
+                    dialog.ButtonAcceptExternalForces.PerformClick()
                 End Sub)
             main.Refresh()
             Assert.Equal(1, minusWarnings)
